@@ -17,6 +17,11 @@ Public Class Form1Tests
         Return form.Controls("txtCheck")
     End Function
 
+    Private Shared Sub AssertPanel(panel As Object, text As String, color As Color)
+        Assert.Equal(text, panel.ButtonText)
+        Assert.Equal(color, panel.BackColor)
+    End Sub
+
     Private Shared Function Shown() As Form1
         Dim form As New Form1()
         form.Show()
@@ -26,11 +31,9 @@ Public Class Form1Tests
     <Fact>
     Public Sub StartShowsPlaceholderAndBlankPanel()
         Using form = Shown()
-            Dim panel As Object = form.Controls("txtCheck")
             Assert.Equal("PalindromeMe", form.Text)
             Assert.Equal("ENTER TEXT HERE", form.Controls("txtPalindrome").Text)
-            Assert.Equal("", panel.ButtonText)
-            Assert.Equal(Color.DimGray, panel.BackColor)
+            AssertPanel(form.Controls("txtCheck"), "", Color.DimGray)
             Assert.True(form.Controls("btnCheck").Enabled)
         End Using
     End Sub
@@ -39,12 +42,10 @@ Public Class Form1Tests
     Public Sub CheckGivesVerdictIgnoringSpaces()
         Using form = Shown()
             Dim panel As Object = Check(form, "NEVER ODD OR EVEN")
-            Assert.Equal("PALINDROME", panel.ButtonText)
-            Assert.Equal(Color.Green, panel.BackColor)
+            AssertPanel(panel, "PALINDROME", Color.Green)
 
             Check(form, "HELLO THERE")
-            Assert.Equal("NOT PALINDROME", panel.ButtonText)
-            Assert.Equal(Color.Maroon, panel.BackColor)
+            AssertPanel(panel, "NOT PALINDROME", Color.Maroon)
         End Using
     End Sub
 
@@ -52,13 +53,10 @@ Public Class Form1Tests
     Public Sub NothingToCheckGivesNoVerdict()
         Using form = Shown()
             Dim box As Control = form.Controls("txtPalindrome")
-            For Each phrase In {"ENTER TEXT HERE", "   "}
-                Dim panel As Object = Check(form, phrase)
-                Assert.Equal("", panel.ButtonText)
-                Assert.Equal(Color.DimGray, panel.BackColor)
+            For Each phrase In {"   ", "ENTER TEXT HERE"}
+                AssertPanel(Check(form, phrase), "", Color.DimGray)
                 Assert.True(box.Focused)
             Next
-            Check(form, "ENTER TEXT HERE")
             Assert.Equal("", box.Text)
         End Using
     End Sub
@@ -69,8 +67,7 @@ Public Class Form1Tests
             Dim panel As Object = Check(form, "ABBA")
             ClickOn(form, "txtPalindrome")
             Assert.Equal("", form.Controls("txtPalindrome").Text)
-            Assert.Equal("", panel.ButtonText)
-            Assert.Equal(Color.DimGray, panel.BackColor)
+            AssertPanel(panel, "", Color.DimGray)
         End Using
         Using form As New Form1()
             form.Controls("txtPalindrome").Text = ""
