@@ -6,7 +6,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub TxtPalindrome_TxtChged(sender As Object, e As EventArgs) Handles txtPalindrome.TextChanged
+    Private Sub TxtPalindrome_TextChanged(sender As Object, e As EventArgs) Handles txtPalindrome.TextChanged
         btnCheck.Enabled = True
     End Sub
 
