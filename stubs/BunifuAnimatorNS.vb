@@ -1,7 +1,5 @@
 ' Stand-in for the Bunifu controls library's animator: it keeps the settings and decorations that the
 ' form gives it; the form never starts an animation.
-Imports System.Collections.Generic
-
 Namespace BunifuAnimatorNS
     Public Enum AnimationType
         HorizSlide

@@ -1,6 +1,4 @@
 ' Stand-in for the Bunifu controls library's BunifuElipse: rounds the corners of its target control.
-Imports System.Drawing.Drawing2D
-
 Namespace Bunifu.Framework.UI
     Public Class BunifuElipse
         Inherits Component

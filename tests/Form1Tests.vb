@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports checkPalindrome
-Imports Xunit
-
 ' Drives Form1 through its controls' own events, as a user's clicks and typing do. Typing leaves
 ' upper case (the input box's CharacterCasing), so the phrases are given in upper case.
 Public Class Form1Tests
